@@ -110,6 +110,7 @@ Partial Class DeltaForm
         Me.NCos.Enabled = False
         Me.NCos.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NCos.Location = New System.Drawing.Point(451, 158)
+        Me.NCos.Minimum = New Decimal(New Integer() {1, 0, 0, -2147483648})
         Me.NCos.Name = "NCos"
         Me.NCos.Size = New System.Drawing.Size(82, 26)
         Me.NCos.TabIndex = 5

@@ -69,6 +69,11 @@ Public Class DeltaFormTests
     Public Sub AngleRecomputesTopAndHeightForTheSameSide()
         Using form = StartForm()
             Box(form, "NFreq").Value = 14
+            Box(form, "NSudut").Value = 120
+            Assert.Equal(7.293D, Shown(Box(form, "NSide")))
+            Assert.Equal(12.632D, Shown(Box(form, "NTop")))
+            Assert.Equal(3.646D, Shown(Box(form, "NTinggi")))
+
             Box(form, "NSide").Value = 13
             Box(form, "NSudut").Value = 90
             Assert.Equal(13D, Box(form, "NSide").Value)
