@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-
 Public Class DeltaFormTests
 
     ' The form as My.MyApplication creates it at the start, shown as a person sees it.
