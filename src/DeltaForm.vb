@@ -23,10 +23,8 @@ Public Class DeltaForm
 
     Private Sub NSudut_ValueChanged(sender As Object, e As EventArgs) Handles NSudut.ValueChanged
         NCos.Value = Math.Cos(NSudut.Value * Math.PI / 180)
-        ' Stepping up then down nudges NSide by one increment and back, so NSide_ValueChanged
-        ' reruns with the new cosine.
-        NSide.UpButton()
-        NSide.DownButton()
+        ' NSide_ValueChanged reruns with the new cosine for the same side.
+        NSide_ValueChanged(NSide, EventArgs.Empty)
     End Sub
 
     Private Sub NSide_ValueChanged(sender As Object, e As EventArgs) Handles NSide.ValueChanged
@@ -66,12 +64,12 @@ Public Class DeltaForm
 
         If NPanjangHitung.Value < NTotal.Value Then
             If selisih > 0.001 Then
-                NSide.Value -= 0.001
+                NSide.Value += 0.001
             End If
 
         Else
-            If selisih > 0.001 Then
-                NSide.Value += 0.001
+            If selisih < -0.001 Then
+                NSide.Value -= 0.001
             End If
 
         End If
